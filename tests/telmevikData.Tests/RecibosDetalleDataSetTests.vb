@@ -21,6 +21,10 @@ Public Class RecibosDetalleDataSetTests
         Return ds
     End Function
 
+    Private Shared Function AddLine(table As RecibosDetalleDataSet.RecibosDetalleDataTable, id As Guid) As RecibosDetalleDataSet.RecibosDetalleRow
+        Return table.AddRecibosDetalleRow(id, ReciboId, OtherId, 1D, OtherId, Alta, 1, Alta, 1, OtherId)
+    End Function
+
     Private Shared Sub AssertSameLines(expected As RecibosDetalleDataSet, actual As RecibosDetalleDataSet)
         Assert.Equal(expected.RecibosDetalle.Count, actual.RecibosDetalle.Count)
         For i As Integer = 0 To expected.RecibosDetalle.Count - 1
@@ -49,7 +53,7 @@ Public Class RecibosDetalleDataSetTests
     <Fact>
     Public Sub RefusesDuplicateIdAndMissingReciboIdAndKeepsItsRows()
         Dim table As RecibosDetalleDataSet.RecibosDetalleDataTable = TwoLines().RecibosDetalle
-        Assert.Throws(Of ConstraintException)(Sub() table.AddRecibosDetalleRow(FullId, OtherId, OtherId, 1D, OtherId, Alta, 1, Alta, 1, OtherId))
+        Assert.Throws(Of ConstraintException)(Sub() AddLine(table, FullId))
         Dim row As RecibosDetalleDataSet.RecibosDetalleRow = table.NewRecibosDetalleRow()
         row.Id = OtherId
         Assert.Throws(Of NoNullAllowedException)(Sub() table.AddRecibosDetalleRow(row))
@@ -100,7 +104,7 @@ Public Class RecibosDetalleDataSetTests
         Dim changed As RecibosDetalleDataSet.RecibosDetalleRow = table(1)
         Dim removed As RecibosDetalleDataSet.RecibosDetalleRow = table(0)
         changed.Importe = 8D
-        Dim added As RecibosDetalleDataSet.RecibosDetalleRow = table.AddRecibosDetalleRow(OtherId, ReciboId, OtherId, 1D, OtherId, Alta, 1, Alta, 1, OtherId)
+        Dim added As RecibosDetalleDataSet.RecibosDetalleRow = AddLine(table, OtherId)
         table.RemoveRecibosDetalleRow(removed)
         Assert.Equal({"Changing Change", "Changed Change", "Changing Add", "Changed Add",
                       "Deleting Delete", "Deleted Delete", "Changing Commit", "Changed Commit"}, seen)
@@ -155,7 +159,7 @@ Public Class RecibosDetalleDataSetTests
         Assert.Equal(SchemaSerializationMode.ExcludeSchema, clone.SchemaSerializationMode)
         AssertSameLines(ds, CType(ds.Copy(), RecibosDetalleDataSet))
         Dim tableClone As RecibosDetalleDataSet.RecibosDetalleDataTable = CType(ds.RecibosDetalle.Clone(), RecibosDetalleDataSet.RecibosDetalleDataTable)
-        tableClone.AddRecibosDetalleRow(OtherId, ReciboId, OtherId, 1D, OtherId, Alta, 1, Alta, 1, OtherId)
+        AddLine(tableClone, OtherId)
         Assert.Equal(1D, tableClone.FindById(OtherId).Importe)
         clone.Merge(ds)
         AssertSameLines(ds, clone)
